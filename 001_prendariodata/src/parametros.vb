@@ -1,12 +1,13 @@
 Public Class parametros
     ''' <summary>
-    ''' Host comes from the per-user server setting; CommandTimeout is in seconds.
+    ''' Host and password come from the per-user server and password settings; CommandTimeout is in
+    ''' seconds.
     ''' </summary>
     Public Shared Function ConnectionString()
         Dim connString As New Npgsql.NpgsqlConnectionStringBuilder
         connString.Host = LocalServer()
         connString.UserName = "postgres"
-        connString.Password = "<password>"
+        connString.Password = GetSetting("prendario", "keys", "password")
         connString.Database = "dorronor"
         connString.CommandTimeout = 1000
         Return connString.ConnectionString
@@ -20,6 +21,7 @@ Public Class parametros
         lServer = GetSetting("prendario", "keys", "server")
         If lServer.Length = 0 Then
             SaveSetting("prendario", "keys", "server", "server")
+            lServer = "server"
         End If
         Return lServer
     End Function

@@ -43,9 +43,8 @@ Public Class tanda
         Dim query As New execQuery("select importe,comision,pago from tanda_tandas")
         Dim rs As DataTable = query.QueryResult
 
-        ' Slot 0 exists before the loop, so the first row fills it and each later row grows the
-        ' array by one.
-        Dim result(0) As DatosTanda
+        ' The array starts empty and each row grows it by one, so no rows give no slots.
+        Dim result(-1) As DatosTanda
         Dim I As Integer = 0
 
         For Each dr As DataRow In rs.Rows

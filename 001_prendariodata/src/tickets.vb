@@ -63,8 +63,8 @@ Public Class tickets
         Function save() As String
             Dim ref As String
             Dim estatus As Integer
-            ' New receipts get a twelve-digit reference from the clock, year to second.
-            ref = Now.ToString("yyMMddHHmmss")
+            ' New receipts get a fifteen-digit reference from the clock, year to millisecond.
+            ref = Now.ToString("yyMMddHHmmssfff")
 
             estatus = 1
             ' A reopened receipt keeps the payment and change stored on one of its lines, not

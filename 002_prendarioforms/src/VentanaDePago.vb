@@ -1,6 +1,6 @@
 ''' <summary>
-''' Opens frmVentanaDePago modally as a payment of the total; after ACEPTAR it holds what was
-''' counted and the change.
+''' Opens frmVentanaDePago modally as a payment of the total; show tells whether ACEPTAR closed it,
+''' and then it holds what was counted and the change.
 ''' </summary>
 Public Class VentanaDePago
     Private _aCobrar As Double
@@ -11,14 +11,14 @@ Public Class VentanaDePago
         _aCobrar = total
     End Sub
 
-    Public Sub show()
+    Public Function show() As Boolean
         Using frm As New frmVentanaDePago(frmVentanaDePago.tipoPago.pago)
             frm.aCobrar = _aCobrar
-            frm.ShowDialog()
+            show = frm.ShowDialog() = DialogResult.OK
             _pago = frm.pago
             _Cambio = frm.cambio
         End Using
-    End Sub
+    End Function
 
     Public ReadOnly Property pago() As Double
         Get

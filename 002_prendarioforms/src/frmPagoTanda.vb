@@ -117,13 +117,16 @@ Public Class frmPagoTanda
 
         Dim vp As New VentanaDePago(total)
 
-        vp.show()
+        Dim aceptado As Boolean = vp.show()
 
         Dim pagado As Double
         Dim cambio As Double
 
         pagado = vp.pago
         cambio = vp.Cambio
+
+        ' A closed window or a short count records nothing.
+        If Not aceptado Or cambio < 0 Then Exit Sub
 
         PlainMessage.show("Entrega " & cambio.ToString("c2") & " De Cambio", PlainMessage.PlainMessageType.Asterisk, Nothing)
 

@@ -50,6 +50,7 @@ Public Class frmVentanaDePago
         cambio
     End Enum
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.DialogResult = DialogResult.OK
         Me.Close()
     End Sub
 

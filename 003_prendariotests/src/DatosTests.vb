@@ -51,10 +51,20 @@ Public Class DatosTests
         Dim servidor = GetSetting("prendario", "keys", "server")
         Try
             DeleteSetting("prendario", "keys", "server")
-            parametros.LocalServer()
             Assert.Equal("server", parametros.LocalServer())
         Finally
             SaveSetting("prendario", "keys", "server", servidor)
+        End Try
+    End Sub
+
+    <Fact>
+    Sub ConnectionStringTomaLaClaveDeLaConfiguracion()
+        Dim clave = GetSetting("prendario", "keys", "password")
+        Try
+            SaveSetting("prendario", "keys", "password", "otra clave")
+            Assert.Equal("otra clave", New Npgsql.NpgsqlConnectionStringBuilder(CStr(parametros.ConnectionString)).Password)
+        Finally
+            SaveSetting("prendario", "keys", "password", clave)
         End Try
     End Sub
 

@@ -152,6 +152,29 @@ Public Class PagoTandaTests
         Assert.Equal({0D, 120D}, t.AsEnumerable.Select(Function(r) r.Field(Of Decimal)("importe")))
     End Sub
 
+    ''' <summary>Closing the count window, or accepting a short count, records nothing.</summary>
+    <Fact>
+    Sub UnPagoCanceladoOIncompletoNoSeGuarda()
+        Dim id = Contrato(3, Today.AddDays(60), Today.AddDays(7), 0)
+        Ejecuta(Sub()
+                    Dim frm = Pantalla()
+                    Pulsa(frm, "BUSCAR")
+                    Pulsa(Elemento(frm, "p1"), "PAGAR")
+                    Pulsa(Elemento(frm, "p1"), "PAGAR")
+                End Sub,
+                Escribe(id),
+                Sub(f)
+                    Cuenta(f, "txt4").Value = "2"
+                    f.Close()
+                End Sub,
+                Sub(f)
+                    Cuenta(f, "txt4").Value = "1"
+                    Pulsa(f, "ACEPTAR")
+                End Sub)
+
+        Assert.Equal(0, Sql("select pagado from tanda_contratos where id = @p0", id).Rows(0)(0))
+    End Sub
+
     ''' <summary>Numero 10 drops the interest from the installment and from the late interest.</summary>
     <Fact>
     Sub UnContratoNumeroDiezNoPagaInteres()
