@@ -2,9 +2,9 @@ Public Class btnDenominacion
     Private _denominacion As Double
     Private _readonly As Boolean
     Public Event tText_Changed(ByVal sender As Object, ByVal e As System.EventArgs)
-    Public Property Tittle() As String
+    Public Property Title() As String
         Get
-            Tittle = Label1.Text
+            Title = Label1.Text
         End Get
         Set(ByVal value As String)
             Label1.Text = value
@@ -54,7 +54,7 @@ Public Class btnDenominacion
         Get
             ' Val reads only the leading digits, so an empty or non-numeric count gives 0 and
             ' "12abc" counts as 12. A count of "12" in a denomination of 50 gives 600.
-            Return Val(Value) * Val(denominacion)
+            Return Val(Value) * denominacion
         End Get
     End Property
     Public Property readOnlyText() As Boolean

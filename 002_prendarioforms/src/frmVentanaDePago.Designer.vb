@@ -99,7 +99,7 @@ Partial Class frmVentanaDePago
         Me.txt1.textBackGround = System.Drawing.SystemColors.Window
         Me.txt1.textForeColor = System.Drawing.SystemColors.WindowText
         Me.txt1.TitleFontColor = System.Drawing.Color.White
-        Me.txt1.Tittle = "$1,000.00"
+        Me.txt1.Title = "$1,000.00"
         Me.txt1.Value = "0"
         '
         'txt2
@@ -115,7 +115,7 @@ Partial Class frmVentanaDePago
         Me.txt2.textBackGround = System.Drawing.SystemColors.Window
         Me.txt2.textForeColor = System.Drawing.SystemColors.WindowText
         Me.txt2.TitleFontColor = System.Drawing.Color.White
-        Me.txt2.Tittle = "$500.00"
+        Me.txt2.Title = "$500.00"
         Me.txt2.Value = "0"
         '
         'txt3
@@ -131,7 +131,7 @@ Partial Class frmVentanaDePago
         Me.txt3.textBackGround = System.Drawing.SystemColors.Window
         Me.txt3.textForeColor = System.Drawing.SystemColors.WindowText
         Me.txt3.TitleFontColor = System.Drawing.Color.White
-        Me.txt3.Tittle = "$200.00"
+        Me.txt3.Title = "$200.00"
         Me.txt3.Value = "0"
         '
         'txt4
@@ -147,7 +147,7 @@ Partial Class frmVentanaDePago
         Me.txt4.textBackGround = System.Drawing.SystemColors.Window
         Me.txt4.textForeColor = System.Drawing.SystemColors.WindowText
         Me.txt4.TitleFontColor = System.Drawing.Color.White
-        Me.txt4.Tittle = "$100.00"
+        Me.txt4.Title = "$100.00"
         Me.txt4.Value = "0"
         '
         'txt5
@@ -163,7 +163,7 @@ Partial Class frmVentanaDePago
         Me.txt5.textBackGround = System.Drawing.SystemColors.Window
         Me.txt5.textForeColor = System.Drawing.SystemColors.WindowText
         Me.txt5.TitleFontColor = System.Drawing.Color.White
-        Me.txt5.Tittle = "$50.00"
+        Me.txt5.Title = "$50.00"
         Me.txt5.Value = "0"
         '
         'txt6
@@ -179,7 +179,7 @@ Partial Class frmVentanaDePago
         Me.txt6.textBackGround = System.Drawing.SystemColors.Window
         Me.txt6.textForeColor = System.Drawing.SystemColors.WindowText
         Me.txt6.TitleFontColor = System.Drawing.Color.White
-        Me.txt6.Tittle = "$20.00"
+        Me.txt6.Title = "$20.00"
         Me.txt6.Value = "0"
         '
         'txt7
@@ -195,7 +195,7 @@ Partial Class frmVentanaDePago
         Me.txt7.textBackGround = System.Drawing.SystemColors.Window
         Me.txt7.textForeColor = System.Drawing.SystemColors.WindowText
         Me.txt7.TitleFontColor = System.Drawing.Color.White
-        Me.txt7.Tittle = "$10.00"
+        Me.txt7.Title = "$10.00"
         Me.txt7.Value = "0"
         '
         'txt8
@@ -211,7 +211,7 @@ Partial Class frmVentanaDePago
         Me.txt8.textBackGround = System.Drawing.SystemColors.Window
         Me.txt8.textForeColor = System.Drawing.SystemColors.WindowText
         Me.txt8.TitleFontColor = System.Drawing.Color.White
-        Me.txt8.Tittle = "$5.00"
+        Me.txt8.Title = "$5.00"
         Me.txt8.Value = "0"
         '
         'txt9
@@ -227,7 +227,7 @@ Partial Class frmVentanaDePago
         Me.txt9.textBackGround = System.Drawing.SystemColors.Window
         Me.txt9.textForeColor = System.Drawing.SystemColors.WindowText
         Me.txt9.TitleFontColor = System.Drawing.Color.White
-        Me.txt9.Tittle = "$2.00"
+        Me.txt9.Title = "$2.00"
         Me.txt9.Value = "0"
         '
         'txt10
@@ -243,7 +243,7 @@ Partial Class frmVentanaDePago
         Me.txt10.textBackGround = System.Drawing.SystemColors.Window
         Me.txt10.textForeColor = System.Drawing.SystemColors.WindowText
         Me.txt10.TitleFontColor = System.Drawing.Color.White
-        Me.txt10.Tittle = "$1.00"
+        Me.txt10.Title = "$1.00"
         Me.txt10.Value = "0"
         '
         'txt11
@@ -259,7 +259,7 @@ Partial Class frmVentanaDePago
         Me.txt11.textBackGround = System.Drawing.SystemColors.Window
         Me.txt11.textForeColor = System.Drawing.SystemColors.WindowText
         Me.txt11.TitleFontColor = System.Drawing.Color.White
-        Me.txt11.Tittle = "$0.50"
+        Me.txt11.Title = "$0.50"
         Me.txt11.Value = "0"
         '
         'txt12
@@ -275,7 +275,7 @@ Partial Class frmVentanaDePago
         Me.txt12.textBackGround = System.Drawing.SystemColors.Window
         Me.txt12.textForeColor = System.Drawing.SystemColors.WindowText
         Me.txt12.TitleFontColor = System.Drawing.Color.White
-        Me.txt12.Tittle = "$0.20"
+        Me.txt12.Title = "$0.20"
         Me.txt12.Value = "0"
         '
         'txt13
@@ -291,7 +291,7 @@ Partial Class frmVentanaDePago
         Me.txt13.textBackGround = System.Drawing.SystemColors.Window
         Me.txt13.textForeColor = System.Drawing.SystemColors.WindowText
         Me.txt13.TitleFontColor = System.Drawing.Color.White
-        Me.txt13.Tittle = "$0.10"
+        Me.txt13.Title = "$0.10"
         Me.txt13.Value = "0"
         '
         'txt14
@@ -307,7 +307,7 @@ Partial Class frmVentanaDePago
         Me.txt14.textBackGround = System.Drawing.SystemColors.Window
         Me.txt14.textForeColor = System.Drawing.SystemColors.WindowText
         Me.txt14.TitleFontColor = System.Drawing.Color.White
-        Me.txt14.Tittle = "$0.05"
+        Me.txt14.Title = "$0.05"
         Me.txt14.Value = "0"
         '
         'txtPagar
@@ -325,7 +325,7 @@ Partial Class frmVentanaDePago
         Me.txtPagar.textBackGround = System.Drawing.Color.LimeGreen
         Me.txtPagar.textForeColor = System.Drawing.Color.White
         Me.txtPagar.TitleFontColor = System.Drawing.Color.White
-        Me.txtPagar.Tittle = "A Pagar:"
+        Me.txtPagar.Title = "A Pagar:"
         Me.txtPagar.Value = "0"
         '
         'txtPago
@@ -343,7 +343,7 @@ Partial Class frmVentanaDePago
         Me.txtPago.textBackGround = System.Drawing.Color.Green
         Me.txtPago.textForeColor = System.Drawing.Color.White
         Me.txtPago.TitleFontColor = System.Drawing.Color.White
-        Me.txtPago.Tittle = "Su Pago:"
+        Me.txtPago.Title = "Su Pago:"
         Me.txtPago.Value = "0"
         '
         'txtCambio
@@ -361,7 +361,7 @@ Partial Class frmVentanaDePago
         Me.txtCambio.textBackGround = System.Drawing.Color.LimeGreen
         Me.txtCambio.textForeColor = System.Drawing.Color.White
         Me.txtCambio.TitleFontColor = System.Drawing.Color.White
-        Me.txtCambio.Tittle = "Cambio:"
+        Me.txtCambio.Title = "Cambio:"
         Me.txtCambio.Value = "0"
         '
         'Button1
