@@ -6,11 +6,11 @@ Public Class frmPlainMessage
         OK
     End Enum
 
-    Private Sub PlainMessageYesNo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPlainMessage_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnYes.Click
+    Private Sub BtnYes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnYes.Click
         _result = MessageResult.Yes
         Me.Close()
     End Sub
@@ -34,7 +34,7 @@ Public Class frmPlainMessage
             Return _ComboResult
         End Get
     End Property
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNO.Click
+    Private Sub btnNO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNO.Click
         _result = MessageResult.No
         Me.Close()
     End Sub
