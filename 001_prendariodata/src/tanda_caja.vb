@@ -23,7 +23,6 @@ Public Class tanda_caja
     ''' </summary>
     Sub cargo(ByVal importe As Double, ByVal concepto As String, ByVal cuenta As String, ByVal fecha As DateTime, ByVal hora As DateTime)
         Dim sql_cargo As String
-        Dim rs As DataTable = New DataTable
 
         sql_cargo = "insert into tanda_cajas(cargo,abono,cuenta,fecha,hora,usuario,concepto) {0}"
 
@@ -33,9 +32,7 @@ Public Class tanda_caja
                 String.Format("values({0},{1},@cuenta,'{2}','{3}',@usuario,@concepto)", _
                     importe, 0, fecha.ToString("yyyy-MM-dd"), hora.ToString("HH:mm:ss")))
 
-        rs = consulta(sql_cargo, New NpgsqlParameter("@cuenta", cuenta), New NpgsqlParameter("@usuario", Environment.UserName.ToUpper), New NpgsqlParameter("@concepto", concepto))
-        ' The returned table holds no rows and is dropped.
-        rs = Nothing
+        consulta(sql_cargo, New NpgsqlParameter("@cuenta", cuenta), New NpgsqlParameter("@usuario", Environment.UserName.ToUpper), New NpgsqlParameter("@concepto", concepto))
 
 
     End Sub
@@ -44,17 +41,15 @@ Public Class tanda_caja
     ''' Mirror of cargo: the amount goes in abono and cargo is 0.
     ''' </summary>
     Sub abono(ByVal importe As Double, ByVal concepto As String, ByVal cuenta As String, ByVal fecha As DateTime, ByVal hora As DateTime)
-        Dim sql_cargo As String
-        Dim rs As DataTable = New DataTable
+        Dim sql_abono As String
 
-        sql_cargo = "insert into tanda_cajas(cargo,abono,cuenta,fecha,hora,usuario,concepto) {0}"
+        sql_abono = "insert into tanda_cajas(cargo,abono,cuenta,fecha,hora,usuario,concepto) {0}"
 
-        sql_cargo = String.Format(sql_cargo, _
+        sql_abono = String.Format(sql_abono, _
                 String.Format("values({0},{1},@cuenta,'{2}','{3}',@usuario,@concepto)", _
                     0, importe, fecha.ToString("yyyy-MM-dd"), hora.ToString("HH:mm:ss")))
 
-        rs = consulta(sql_cargo, New NpgsqlParameter("@cuenta", cuenta), New NpgsqlParameter("@usuario", Environment.UserName.ToUpper), New NpgsqlParameter("@concepto", concepto))
-        rs = Nothing
+        consulta(sql_abono, New NpgsqlParameter("@cuenta", cuenta), New NpgsqlParameter("@usuario", Environment.UserName.ToUpper), New NpgsqlParameter("@concepto", concepto))
 
     End Sub
 End Class

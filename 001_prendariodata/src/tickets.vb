@@ -99,13 +99,13 @@ Public Class tickets
                 sql = "insert into tanda_tickets (concepto,importe,fecha,referencia,estatus, otro) values(@concepto,'{0}',current_date,@referencia,{1},{2});"
                 sql = String.Format(sql, item.Importe, estatus, otros)
 
-                Dim rs As DataTable = consulta(sql, New NpgsqlParameter("@concepto", item.Descripcion), New NpgsqlParameter("@referencia", ref))
+                consulta(sql, New NpgsqlParameter("@concepto", item.Descripcion), New NpgsqlParameter("@referencia", ref))
 
                 ' Lines added to an existing receipt go in with estatus 0, then every line of the
                 ' reference is set to 1, so all end at 1.
                 If estatus = 0 Then
                     sql = "update tanda_tickets set estatus = 1 where referencia = @ref"
-                    rs = consulta(sql, New NpgsqlParameter("@ref", ref))
+                    consulta(sql, New NpgsqlParameter("@ref", ref))
 
                 End If
 

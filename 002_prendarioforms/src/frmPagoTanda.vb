@@ -135,26 +135,20 @@ Public Class frmPagoTanda
         ' installments that busca compares against.
         q = String.Format("update tanda_contratos set estatus = 'AC', pagado = {0}, atrasados = {1} where id = {2}", num, atrasados, id)
 
-        Dim dt As DataTable
-
         Dim de As New prendario.data.execQuery(q)
 
-        dt = de.QueryResult
-
-        dt = Nothing
-
-        Dim tickit(1) As prendario.data.tickets.TandaTicket.TicketData
+        Dim ticket(1) As prendario.data.tickets.TandaTicket.TicketData
 
         'Pago de Tanda
-        tickit(0) = New prendario.data.tickets.TandaTicket.TicketData
-        tickit(0).Descripcion = "Pago " & num & " de 10 TandaLana"
-        tickit(0).Importe = (interes + pago)
+        ticket(0) = New prendario.data.tickets.TandaTicket.TicketData
+        ticket(0).Descripcion = "Pago " & num & " de 10 TandaLana"
+        ticket(0).Importe = (interes + pago)
 
-        tickit(1) = New prendario.data.tickets.TandaTicket.TicketData
-        tickit(1).Descripcion = "Interes Moratorio"
-        tickit(1).Importe = moratoria
+        ticket(1) = New prendario.data.tickets.TandaTicket.TicketData
+        ticket(1).Descripcion = "Interes Moratorio"
+        ticket(1).Importe = moratoria
 
-        Dim t As New prendario.data.tickets.TandaTicket(tickit, total, pagado, cambio, 0, "")
+        Dim t As New prendario.data.tickets.TandaTicket(ticket, total, pagado, cambio, 0, "")
         t.save()
 
         PlainMessage.show("Gracias Por Su Pago", PlainMessage.PlainMessageType.Asterisk, Nothing)
